@@ -11,7 +11,7 @@ Partial Public Class Form1
         ' the stored score.
         My.Settings.Score = Label32.Text
     End Sub
-    Private Sub Label30_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label30_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label30.DoubleClick
         ' The question is asked in the interface language, and the score is reset only on Yes.
         If My.Settings.Lang = True Then
             If MsgBox("Would You Like To Reset Top Score?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
@@ -29,10 +29,10 @@ Partial Public Class Form1
         My.Settings.Score = 0
         Label32.Text = 0
     End Sub
-    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        End
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+        Close()
     End Sub
-    Private Sub NewGameToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NewGameToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewGameToolStripMenuItem.Click
         NewGame()
         If My.Settings.Lang = True Then
             Me.Text = "Keyboard Training"
@@ -43,10 +43,10 @@ Partial Public Class Form1
         ' gstr marks a game as running. It drives the title hint and enables Pause and Give Up.
         gstr = True
     End Sub
-    Private Sub GiveUpToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub GiveUpToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GiveUpToolStripMenuItem.Click
         GameOver()
     End Sub
-    Private Sub EasyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EasyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EasyToolStripMenuItem.Click
         diff = "easy"
         EasyToolStripMenuItem.Checked = True
         MediumToolStripMenuItem.Checked = False
@@ -63,7 +63,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same rule as Easy: only the chosen level stays checked, and a nonzero score ends the game.
     ''' </summary>
-    Private Sub MediumToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MediumToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MediumToolStripMenuItem.Click
         diff = "med"
         EasyToolStripMenuItem.Checked = False
         MediumToolStripMenuItem.Checked = True
@@ -75,7 +75,7 @@ Partial Public Class Form1
             GameOver()
         End If
     End Sub
-    Private Sub HardToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HardToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HardToolStripMenuItem.Click
         diff = "hard"
         EasyToolStripMenuItem.Checked = False
         MediumToolStripMenuItem.Checked = False
@@ -87,7 +87,7 @@ Partial Public Class Form1
             GameOver()
         End If
     End Sub
-    Private Sub ImpossibleToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ImpossibleToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImpossibleToolStripMenuItem.Click
         diff = "impo"
         EasyToolStripMenuItem.Checked = False
         MediumToolStripMenuItem.Checked = False
@@ -99,10 +99,10 @@ Partial Public Class Form1
             GameOver()
         End If
     End Sub
-    Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
         About.ShowDialog()
     End Sub
-    Private Sub HelpToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HelpToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripMenuItem.Click
         Help.ShowDialog()
     End Sub
     Private Sub OtionsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OtionsToolStripMenuItem.Click
