@@ -643,7 +643,7 @@ Partial Class Form1
         Me.Label29.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.0!)
         Me.Label29.Location = New System.Drawing.Point(240, 190)
         Me.Label29.Name = "Label29"
-        Me.Label29.Text = "20"
+        Me.Label29.Text = "0"
         Me.Label29.Visible = False
         '
         'Label30
