@@ -4,6 +4,10 @@ Partial Public Class Form1
     Dim score As Double
     Dim diff As String = "easy"
     Dim timer As Double
+    Dim gstr As Boolean
+    Dim paused As Boolean
+    Dim lit As Panel
+    Dim pick As New Random
 
     Friend WithEvents Label28 As System.Windows.Forms.Label
     Friend WithEvents Time As System.Windows.Forms.Timer
@@ -50,11 +54,6 @@ Partial Public Class Form1
 
         Time.Start()
     End Sub
-    Dim gstr As Boolean
-    Dim paused As Boolean
-    Dim lit As Panel
-    Dim pick As New Random
-
     Private Sub rndgame()
         KeysUnlit()
         lit = Controls("Panel" & pick.Next(1, 27))
