@@ -658,7 +658,7 @@ Partial Class Form1
         '
         Me.Label32.AutoSize = True
         Me.Label32.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.0!)
-        Me.Label32.Location = New System.Drawing.Point(440, 190)
+        Me.Label32.Location = New System.Drawing.Point(465, 190)
         Me.Label32.Name = "Label32"
         Me.Label32.Text = "0"
         '
