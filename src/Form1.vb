@@ -15,7 +15,6 @@ Partial Public Class Form1
     Friend WithEvents Label32 As System.Windows.Forms.Label
 
     Private Sub NewGame()
-        Label28.Text = "0"
         rndgame()
 
         Time.Stop()

@@ -8,6 +8,13 @@ Public Class GameTests
         Assert.True(main.Label29.Visible)
         Assert.Equal("20", main.Label29.Text)
         Assert.True(main.Time.Enabled)
+
+        Settings.Score = "0"
+        main.Label32.Text = "0"
+        main.Label28.Text = "7"
+        main.NewGameToolStripMenuItem.PerformClick()
+        Assert.Equal("7", main.Label32.Text)
+        Assert.Equal("0", main.Label28.Text)
     End Sub
 
     <Fact>
