@@ -9,7 +9,6 @@ Public Class GameTests
         Assert.Equal("20", main.Label29.Text)
         Assert.True(main.Time.Enabled)
 
-        Settings.Score = "0"
         main.Label32.Text = "0"
         main.Label28.Text = "7"
         main.NewGameToolStripMenuItem.PerformClick()
