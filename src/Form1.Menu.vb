@@ -40,8 +40,8 @@ Partial Public Class Form1
             My.Settings.Lang = False
             Me.Text = "Entraînement Clavier"
         End If
-        ' gstr marks a game as running. It drives the title hint and enables Pause and Give Up.
-        gstr = True
+        ' gameRunning drives the title hint and enables Pause and Give Up.
+        gameRunning = True
     End Sub
     Private Sub GiveUpToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GiveUpToolStripMenuItem.Click
         GameOver()
@@ -187,7 +187,7 @@ Partial Public Class Form1
             Label31.Text = "Temps:"
             Label30.Text = "Meilleur Score:"
             ' The start hint stays in the title only while no game is running.
-            If gstr = True Then
+            If gameRunning = True Then
                 Me.Text = "Entraînement Clavier"
             Else
                 Me.Text = "Entraînement Clavier - Appuyer Sur Entrée Pour Commencer"
@@ -216,7 +216,7 @@ Partial Public Class Form1
             HelpToolStripMenuItem.Text = "Help"
             Label31.Text = "Time:"
             Label30.Text = "Top Score:"
-            If gstr = True Then
+            If gameRunning = True Then
                 Me.Text = "Keyboard Training"
             Else
                 Me.Text = "Keyboard Training - Press Enter To Start"
@@ -234,14 +234,14 @@ Partial Public Class Form1
         Timer1.Stop()
     End Sub
     Private Sub Events_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EV.Tick
-        ' Pausing clears gstr, so paused is checked too. This keeps Pause and Give Up enabled
+        ' Pausing clears gameRunning, so paused is checked too. This keeps Pause and Give Up enabled
         ' while a game is on hold.
-        If gstr = True Or paused = True Then
+        If gameRunning = True Or paused = True Then
             PauseToolStripMenuItem.Enabled = True
         Else
             PauseToolStripMenuItem.Enabled = False
         End If
-        If gstr = True Or paused = True Then
+        If gameRunning = True Or paused = True Then
             GiveUpToolStripMenuItem.Enabled = True
         Else
             GiveUpToolStripMenuItem.Enabled = False
@@ -258,7 +258,7 @@ Partial Public Class Form1
             paused = True
             pause()
             PauseToolStripMenuItem.Text = "Continue"
-            gstr = False
+            gameRunning = False
             ' Every key turns black while paused, hiding which key is lit.
             Panel1.BackColor = Color.Black
             Panel2.BackColor = Color.Black
@@ -287,7 +287,7 @@ Partial Public Class Form1
             Panel25.BackColor = Color.Black
             Panel26.BackColor = Color.Black
         Else
-            gstr = True
+            gameRunning = True
             PauseToolStripMenuItem.Text = "Pause"
             ' res restarts the play-time counter and marks the game running again before the next
             ' round.
@@ -306,7 +306,7 @@ Partial Public Class Form1
         StatsTime.Stop()
         Time.Stop()
         paused = True
-        gstr = False
+        gameRunning = False
         ' The title tells the player how to resume, in the interface language.
         If My.Settings.Lang = True Then
             Me.Text = "Keyboard Training - Press Space To Start"
@@ -318,7 +318,7 @@ Partial Public Class Form1
     Private Sub res()
         StatsTime.Start()
         paused = False
-        gstr = True
+        gameRunning = True
         NextGame()
     End Sub
     Private Sub YoutubeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles YoutubeToolStripMenuItem.Click

@@ -4,7 +4,7 @@ Partial Public Class Form1
     Dim score As Double
     Dim diff As String = "easy"
     Dim timer As Double
-    Dim gstr As Boolean
+    Dim gameRunning As Boolean
     Dim paused As Boolean
     Dim lit As Panel
     Dim pick As New Random
@@ -84,7 +84,7 @@ Partial Public Class Form1
         My.Settings.times += 1
         My.Settings.ltscore = score
         My.Settings.ttscore += score
-        gstr = False
+        gameRunning = False
         paused = False
         PauseToolStripMenuItem.Text = "Pause"
         KeysUnlit()
@@ -98,11 +98,11 @@ Partial Public Class Form1
         Label28.Text = "0"
     End Sub
     Private Sub Form1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        If e.KeyCode = Keys.Enter And gstr = False And paused = False Then
+        If e.KeyCode = Keys.Enter And gameRunning = False And paused = False Then
             NewGameToolStripMenuItem_Click(sender, e)
         ElseIf e.KeyCode = Keys.Space And paused = True Then
             PauseToolStripMenuItem_Click(sender, e)
-        ElseIf e.KeyCode >= Keys.A And e.KeyCode <= Keys.Z And gstr = True Then
+        ElseIf e.KeyCode >= Keys.A And e.KeyCode <= Keys.Z And gameRunning = True Then
             My.Settings.ttkeys += 1
             If e.KeyCode.ToString() = lit.Controls(0).Text Then
                 Label28.Text += 1
