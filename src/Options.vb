@@ -13,7 +13,7 @@ Public Class Options
         ElseIf TrackBar2.Value = 1 Then
             My.Settings.Lang = False
         End If
-        ' Only Save restarts the practice timer; Cancel does not.
+        ' Only Save restarts Timer1, which applies the layout and language; Cancel does not.
         Form1.Timer1.Start()
         Me.Close()
         Exit Sub
